@@ -9,7 +9,7 @@ Partial Public Class Panel_Bratenia
 #End Region
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Title As String = ""
 
         'Registra el manejador de eventos para tomar todas las excepciones.
@@ -85,6 +85,9 @@ Partial Public Class Panel_Bratenia
 
         LeerTimerxCmb.SelectedIndex = 0
         ApnNumAutoCmb.SelectedIndex = 0
+
+        ArrayNombresReglas = My.Settings.NombreReglas.Split(","c)
+        ArrayNumeroReglas = My.Settings.NumeroReglasDefault.Split(","c)
 
         ' Names and numbers are paired by index. If the counts differ, no rule or SMS controls are
         ' created at all and the settings are written to the error log.
@@ -362,6 +365,7 @@ Partial Public Class Panel_Bratenia
         ' first selections.
         CargandoFormulario = False
 
+        AbrirPuertoDispositivo()
         If ComOpen Then
             PrintLog(String.Format("Puerto {0} abierto.", My.Settings.DeviceCOM), True)
         End If
@@ -382,7 +386,7 @@ Partial Public Class Panel_Bratenia
     End Sub
 
     'Inicia o cierra la escucha TCP
-    Private Sub StartTcpBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartTcpBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTcpBtn.Click
         ' Tag holds the state, 0 for stopped and 1 for listening. A Tag that is still Nothing
         ' compares equal to 0, so the first click starts the server.
         If StartTcpBtn.Tag = 0 Then
@@ -630,5 +634,322 @@ Partial Public Class Panel_Bratenia
         End If
 
     End Function
+
+#Region "Comunicacion"
+
+    'Abre la escucha UDP en el puerto indicado. TiempoUDP existe aunque falle, porque
+    'StartUdpBtn_Click lo detiene en ese caso.
+    Private Sub IniciarUDP(ByVal Puerto As Integer)
+        TiempoUDP = New System.Diagnostics.Stopwatch
+        Try
+            receivingUdpClient = New UdpClient(Puerto)
+        Catch ex As SocketException
+            PrintErrorLog(String.Format("No se pudo abrir el puerto UDP {0}: {1}", Puerto, ex.Message), True, False)
+            Exit Sub
+        End Try
+        RemoteIpEndPoint = New Net.IPEndPoint(Net.IPAddress.Any, 0)
+        ThreadReceive = IniciarEscucha(AddressOf RecibirUDP, Puerto)
+        UdpListening = True
+    End Sub
+
+    'Cerrar el cliente hace que el Receive bloqueado termine con una excepcion y el hilo salga.
+    Private Sub CerrarUDP(ByVal EsperarHilo As Boolean)
+        StopListen = True
+        receivingUdpClient.Close()
+        If EsperarHilo Then ThreadReceive.Join(1000)
+    End Sub
+
+    'Inicia el servidor TCP (modo produccion) en el puerto indicado.
+    Private Sub InitServer(ByVal Puerto As Integer)
+        TiempoUDP = New System.Diagnostics.Stopwatch
+        Try
+            Server = New TcpListener(Net.IPAddress.Any, Puerto)
+            Server.Start()
+        Catch ex As SocketException
+            PrintErrorLog(String.Format("No se pudo abrir el puerto TCP {0}: {1}", Puerto, ex.Message), True, False)
+            Exit Sub
+        End Try
+        ServerThread = IniciarEscucha(AddressOf EscucharTCP, Puerto)
+        TCPListening = True
+    End Sub
+
+    Private Sub StopServer()
+        StopListen = True
+        Server.Stop()
+        If TcpCliente IsNot Nothing Then TcpCliente.Close()
+        ServerThread.Join(1000)
+    End Sub
+
+    'Arranca el hilo de escucha y el tiempo de conexion que muestra TimerUDP.
+    Private Function IniciarEscucha(ByVal Escucha As ThreadStart, ByVal Puerto As Integer) As Thread
+        StopListen = False
+        Dim Hilo As New Thread(Escucha)
+        Hilo.IsBackground = True
+        Hilo.Start()
+        PuertoEscuchaLbl.Text = Puerto.ToString
+        TiempoUDP.Start()
+        TimerUDP.Enabled = True
+        Return Hilo
+    End Function
+
+    Private Sub RecibirUDP()
+        Do Until StopListen
+            Try
+                Dim Datos() As Byte = receivingUdpClient.Receive(RemoteIpEndPoint)
+                iudp = New infoudp With {.Datos = System.Text.Encoding.ASCII.GetString(Datos), .Remoto = RemoteIpEndPoint}
+                Me.Invoke(New ActualizaDatosUDP(AddressOf Mensajeria))
+            Catch ex As Exception
+                If Not StopListen Then PrintErrorLog("Error en la recepcion UDP: " & ex.Message, True, False)
+            End Try
+        Loop
+    End Sub
+
+    'Acepta la conexion del equipo y pasa a Mensajeria cada trama que llega, una por linea.
+    Private Sub EscucharTCP()
+        Do Until StopListen
+            Try
+                TcpCliente = Server.AcceptTcpClient()
+                Dim Remoto As Net.IPEndPoint = CType(TcpCliente.Client.RemoteEndPoint, Net.IPEndPoint)
+                Dim Lector As New StreamReader(TcpCliente.GetStream, System.Text.Encoding.ASCII)
+                Dim Linea As String = Lector.ReadLine()
+                Do Until Linea Is Nothing
+                    iudp = New infoudp With {.Datos = Linea, .Remoto = Remoto, .PorTcp = True}
+                    Me.Invoke(New ActualizaDatosUDP(AddressOf Mensajeria))
+                    Linea = Lector.ReadLine()
+                Loop
+                TcpCliente.Close()
+            Catch ex As Exception
+                If Not StopListen Then PrintErrorLog("Error en la conexion TCP: " & ex.Message, True, False)
+            End Try
+        Loop
+    End Sub
+
+    Private Sub TimerUDP_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerUDP.Tick
+        TiempoUdpLbl.Text = TiempoUDP.Elapsed.ToString("hh\:mm\:ss")
+    End Sub
+
+    'Procesa en el hilo del formulario la trama que dejo iudp: la muestra, la registra y, si el
+    'checksum es correcto, contesta ACK con su ID y numeral. Sin trama nueva no hace nada.
+    Private Sub Mensajeria()
+        Dim Info As infoudp = iudp
+        iudp = Nothing
+        If Info Is Nothing Then Exit Sub
+        Dim Trama As String = Info.Datos.Trim
+        IpRemotaLbl.Text = Info.Remoto.Address.ToString
+        PrintLog(String.Format("RX {0}: {1}", IpRemotaLbl.Text, Trama), True)
+        If Not CheckChecksum(Trama) Then
+            PrintLog("Checksum incorrecto, trama sin ACK: " & Trama, True)
+            Exit Sub
+        End If
+        UltimoIDRecibido = CampoTrama(Trama, ";ID=")
+        NumeralRecibidoStr = CampoTrama(Trama, ";#")
+        Dim Ack As String = AddProtocol("ACK")
+        EnviarTrama(Ack, Info.PorTcp, Info.Remoto)
+        PrintLog("TX " & Ack, True)
+        If My.Settings.PlaySound AndAlso (Trama.Contains("RGP") Or Trama.Contains("RPF") Or Trama.Contains("QTT")) Then
+            My.Computer.Audio.Play(My.Resources.Ding_07, AudioPlayMode.Background)
+        End If
+    End Sub
+
+    'Devuelve el campo de la trama que sigue a Clave, hasta el siguiente ";".
+    Private Function CampoTrama(ByVal Trama As String, ByVal Clave As String) As String
+        Dim Inicio As Integer = Trama.IndexOf(Clave)
+        If Inicio < 0 Then Return ""
+        Inicio += Clave.Length
+        Dim Fin As Integer = Trama.IndexOf(";"c, Inicio)
+        If Fin < 0 Then Fin = Trama.Length
+        Return Trama.Substring(Inicio, Fin - Inicio)
+    End Function
+
+    'Envia una trama ya armada al equipo conectado por TCP, o por UDP a Destino.
+    Private Sub EnviarTrama(ByVal Trama As String, ByVal PorTcp As Boolean, ByVal Destino As Net.IPEndPoint)
+        Dim Bytes() As Byte = System.Text.Encoding.ASCII.GetBytes(Trama)
+        If PorTcp Then
+            TcpCliente.GetStream.Write(Bytes, 0, Bytes.Length)
+        Else
+            receivingUdpClient.Send(Bytes, Bytes.Length, Destino)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Envia un comando al equipo por el medio elegido en "Enviar comandos por". Ack es la
+    ''' respuesta esperada ("NONE" para ninguna). Mientras se arma la lista de comandos
+    ''' (GrabandoPerfil) el comando solo se agrega a ListaComandos.
+    ''' </summary>
+    Friend Sub SendData(ByVal Msg As String, ByVal Ack As String)
+        If GrabandoPerfil Then
+            ListaComandos.Add(Msg)
+            Exit Sub
+        End If
+        AckString = Ack
+        'El "!" de los comandos HS y L0 lo agrega el programa al enviarlos.
+        If Msg.StartsWith("HS") Or Msg.StartsWith("L0") Then Msg = "!" & Msg
+
+        If ComRadioBtn.Checked Then
+            Msg = AddComProtocol(Msg)
+            If DeviceSerialPort.IsOpen Then
+                DeviceSerialPort.Write(Msg)
+                PrintLog("TX COM: " & Msg, True)
+            Else
+                PrintLog("Puerto COM cerrado. Comando no enviado: " & Msg, True)
+            End If
+        ElseIf SmsRadioBtn.Checked Then
+            EnviarSms(AddProtocol(Msg))
+        Else
+            Msg = AddProtocol(Msg)
+            If TcpRadioBtn.Checked AndAlso TCPListening AndAlso TcpCliente IsNot Nothing AndAlso TcpCliente.Connected Then
+                EnviarTrama(Msg, True, Nothing)
+            ElseIf UdpRadioBtn.Checked AndAlso UdpListening AndAlso IpRemotaLbl.Text <> "-.-.-.-" Then
+                EnviarTrama(Msg, False, RemoteIpEndPoint)
+            Else
+                PrintLog("Comando no enviado: " & Msg, True)
+                Exit Sub
+            End If
+            PrintLog("TX: " & Msg, True)
+        End If
+    End Sub
+
+    'True cuando Texto contiene alguno de los caracteres de Caracteres.
+    Private Function HaveIlegalChars(ByVal Texto As String, ByVal Caracteres As String) As Boolean
+        Return Texto.IndexOfAny(Caracteres.ToCharArray) >= 0
+    End Function
+
+    'Abre el puerto serie del equipo elegido en Configuracion y muestra su estado en LedComPB.
+    Private Sub AbrirPuertoDispositivo()
+        Try
+            DeviceSerialPort.PortName = My.Settings.DeviceCOM
+            DeviceSerialPort.Open()
+            ComOpen = True
+            CurrentCOM = My.Settings.DeviceCOM
+            LedComPB.Image = My.Resources.Led_Verde_10x10
+            TimerCOM.Enabled = True
+        Catch ex As Exception
+            LedComPB.Image = My.Resources.Led_Rojo_10x10
+            PrintErrorLog(String.Format("No se pudo abrir el puerto {0}: {1}", My.Settings.DeviceCOM, ex.Message), True, False)
+        End Try
+    End Sub
+
+    'Mono no levanta DataReceived, asi que los puertos serie se leen aqui cada segundo.
+    Private Sub TimerCOM_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerCOM.Tick
+        If DeviceSerialPort.IsOpen Then RecibirCOM(DeviceSerialPort.ReadExisting)
+        If SmsSerialPort2.IsOpen Then RecibirModem(SmsSerialPort2.ReadExisting)
+    End Sub
+
+    Private Sub RecibirCOM(ByVal Datos As String)
+        For Each Linea As String In LineasCompletas(DeviceBuffer, Datos)
+            PrintLog("RX COM: " & Linea, True)
+        Next
+    End Sub
+
+    Private Sub RecibirModem(ByVal Datos As String)
+        For Each Linea As String In LineasCompletas(RxBuffer, Datos)
+            PrintSmsLog(Linea)
+        Next
+    End Sub
+
+    'Agrega Datos a Buffer y devuelve sus lineas completas; lo que aun no tiene fin de linea
+    'queda en Buffer.
+    Private Function LineasCompletas(ByRef Buffer As String, ByVal Datos As String) As String()
+        Buffer &= Datos
+        Dim Fin As Integer = Buffer.LastIndexOf(vbLf)
+        If Fin < 0 Then Return New String() {}
+        Dim Lineas() As String = Buffer.Substring(0, Fin).Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        Buffer = Buffer.Substring(Fin + 1)
+        Return Lineas
+    End Function
+
+    'Envia Texto por SMS al numero de SmsNumberTxt con el modem GSM de My.Settings.SMSCOM, en
+    'modo texto. Las respuestas que siguen (+CMGS, OK, ERROR) las lee TimerCOM.
+    Private Sub EnviarSms(ByVal Texto As String)
+        Dim Numero As String = SmsNumberTxt.Text.Trim
+        If Numero.Length = 0 Then
+            MsgBox("No ha escrito el numero al que enviar el SMS!", MsgBoxStyle.Exclamation, "Atencion!")
+            SmsNumberTxt.Focus()
+            Exit Sub
+        End If
+        Try
+            If Not SmsSerialPort2.IsOpen Then
+                SmsSerialPort2.PortName = My.Settings.SMSCOM
+                SmsSerialPort2.ReadTimeout = 5000
+                SmsSerialPort2.Open()
+                TimerCOM.Enabled = True
+            End If
+            ComandoSmsActual = "AT+CMGF=1"
+            SmsSerialPort2.Write(ComandoSmsActual & vbCr)
+            SmsSerialPort2.ReadTo("OK")
+            PrintSmsLog(ComandoSmsActual & ": OK")
+            ComandoSmsActual = "AT+CMGS=""" & Numero & """"
+            SmsSerialPort2.Write(ComandoSmsActual & vbCr)
+            SmsSerialPort2.ReadTo(">")
+            Texto = Texto.TrimEnd(ControlChars.Cr, ControlChars.Lf)
+            SmsSerialPort2.Write(Texto & ChrW(26))
+            PrintSmsLog(String.Format("SMS a {0}: {1}", Numero, Texto))
+        Catch ex As Exception
+            PrintErrorLog(String.Format("No se pudo enviar el SMS por {0}: {1}", My.Settings.SMSCOM, ex.Message), True, False)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Logs"
+
+    'Agrega una linea con fecha y hora a LogRTB y, con GuardarEnArchivo, al archivo del dia en Log\.
+    Friend Sub PrintLog(ByVal Texto As String, ByVal GuardarEnArchivo As Boolean)
+        LogPath = Application.StartupPath & "\Log\" & Format(Now, "yyyy-MM-dd") & ".txt"
+        EscribirLog(LogRTB, LogPath, Texto, GuardarEnArchivo)
+    End Sub
+
+    'Como PrintLog, en ErrorLogRtb y ErrorLog\; con MostrarMensaje tambien lo muestra en un mensaje.
+    Friend Sub PrintErrorLog(ByVal Texto As String, ByVal GuardarEnArchivo As Boolean, ByVal MostrarMensaje As Boolean)
+        ErrorLogPath = Application.StartupPath & "\ErrorLog\" & Format(Now, "yyyy-MM-dd") & ".txt"
+        EscribirLog(ErrorLogRtb, ErrorLogPath, Texto, GuardarEnArchivo)
+        If MostrarMensaje Then MsgBox(Texto, MsgBoxStyle.Exclamation, "Atencion!")
+    End Sub
+
+    'Respuestas del modem y SMS enviados: LogSMS_RTB y el archivo del dia en SMS_Log\.
+    Private Sub PrintSmsLog(ByVal Texto As String)
+        LogSmsPath = Application.StartupPath & "\SMS_Log\" & Format(Now, "yyyy-MM-dd") & ".txt"
+        EscribirLog(LogSMS_RTB, LogSmsPath, Texto, True)
+    End Sub
+
+    'Escribe la linea en el archivo y en Caja; desde otro hilo la pasa al hilo del formulario.
+    Private Sub EscribirLog(ByVal Caja As RichTextBox, ByVal Archivo As String, ByVal Texto As String, ByVal GuardarEnArchivo As Boolean)
+        Dim Linea As String = Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & Texto.TrimEnd(ControlChars.Cr, ControlChars.Lf) & vbCrLf
+        If GuardarEnArchivo Then
+            SyncLock Caja
+                File.AppendAllText(Archivo, Linea)
+            End SyncLock
+        End If
+        If Caja.InvokeRequired Then
+            Caja.BeginInvoke(New MethodInvoker(Sub() MostrarLinea(Caja, Linea)))
+        Else
+            MostrarLinea(Caja, Linea)
+        End If
+    End Sub
+
+    Private Sub MostrarLinea(ByVal Caja As RichTextBox, ByVal Linea As String)
+        Caja.AppendText(Linea)
+        If Caja Is LogRTB AndAlso LogAutoScrollChk.Checked Then
+            Caja.SelectionStart = Caja.TextLength
+            Caja.ScrollToCaret()
+        End If
+    End Sub
+
+    <ThreadStatic()> Private Shared EnMainExceptionHandler As Boolean
+
+    'Cada excepcion de primera oportunidad, de cualquier hilo, va al log de errores. Las que
+    'ocurran mientras se escribe no vuelven a entrar.
+    Private Sub MainExceptionHandler(ByVal sender As Object, ByVal e As System.Runtime.ExceptionServices.FirstChanceExceptionEventArgs)
+        If EnMainExceptionHandler Then Exit Sub
+        EnMainExceptionHandler = True
+        Try
+            PrintErrorLog(e.Exception.GetType.Name & ": " & e.Exception.Message, True, False)
+        Catch
+        Finally
+            EnMainExceptionHandler = False
+        End Try
+    End Sub
+
+#End Region
 
 End Class

@@ -661,5 +661,77 @@ Partial Public Class Panel_Bratenia
 
 #End Region
 
+#Region "Modelo, perfil y configuracion"
+
+    'Cada modelo de ModeCmb que tiene loader lo corre; los demas dejan la pantalla como esta.
+    Private Sub ModeCmb_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ModeCmb.SelectedIndexChanged
+        Select Case ModeCmb.SelectedItem
+            Case "T1700LP"
+                T1700LP_Loader()
+            Case "TH100"
+                TH100_Loader()
+            Case "TH100W/TH200W"
+                TH100W_Loader()
+        End Select
+    End Sub
+
+    'Lista en Verificacion los timers habilitados del modelo: numero, nombre y segundos.
+    Private Sub TimerListLoader()
+        TimersListBox.Items.Clear()
+        For Each ctrltimer As TimerPanel In TimersTab.Controls.OfType(Of TimerPanel)()
+            If ctrltimer.Enabled Then
+                TimersListBox.Items.Add(String.Format("{0}: {1} ({2} seg.)", ctrltimer.TimerBox.Text, ctrltimer.NombreTimerTxt.Text, ctrltimer.Segundos))
+            End If
+        Next
+    End Sub
+
+    'Agrega los tipos de zona ModZoneTypePrg1 a ModZoneTypePrg16, en dos columnas sobre los botones.
+    Private Sub ZoneTypesLoad()
+        For Zona As Integer = 1 To 16
+            Dim ZoneType As New TiposDeZonas
+            ZoneType.Name = "ModZoneTypePrg" & Zona
+            ZoneType.Label1.Text = "Zona " & Zona
+            ZoneType.Location = New Point(7 + ((Zona - 1) \ 8) * 189, 7 + ((Zona - 1) Mod 8) * 45)
+            ZoneTypesTabPrg.Controls.Add(ZoneType)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Carga un perfil: un archivo de texto con lineas Nombre=Valor. Modelo=[item de ModeCmb] elige
+    ''' el modelo y es lo que devuelve; cualquier otra linea pone el valor en el control de ese
+    ''' nombre (Checked en casillas y botones de opcion, Text en los demas).
+    ''' </summary>
+    Private Function CargarPerfil(ByVal Archivo As String) As String
+        Dim Modelo As String = ""
+        For Each Linea As String In System.IO.File.ReadAllLines(Archivo)
+            Dim Igual As Integer = Linea.IndexOf("="c)
+            If Igual < 1 Then Continue For
+            Dim Nombre As String = Linea.Substring(0, Igual).Trim
+            Dim Valor As String = Linea.Substring(Igual + 1)
+            If Nombre = "Modelo" Then
+                Modelo = Valor
+                ModeCmb.SelectedItem = Valor
+            Else
+                For Each Ctl As Control In Me.Controls.Find(Nombre, True)
+                    If TypeOf Ctl Is CheckBox Then
+                        CType(Ctl, CheckBox).Checked = CBool(Valor)
+                    ElseIf TypeOf Ctl Is RadioButton Then
+                        CType(Ctl, RadioButton).Checked = CBool(Valor)
+                    Else
+                        Ctl.Text = Valor
+                    End If
+                Next
+            End If
+        Next
+        Return Modelo
+    End Function
+
+    Private Sub ConfiguracionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ConfiguracionToolStripMenuItem.Click
+        Using Configuracion As New ConfiguracionPanel
+            Configuracion.ShowDialog(Me)
+        End Using
+    End Sub
+
+#End Region
 
 End Class

@@ -5,7 +5,7 @@ Partial Public Class Panel_Bratenia
 
     '   Declaración de controles.
 
-    Private Sub DeselZoneTypeBtnPrg_Click(sender As Object, e As EventArgs)
+    Private Sub DeselZoneTypeBtnPrg_Click(sender As Object, e As EventArgs) Handles DeselZoneTypeBtnPrg.Click
         For Each ctl As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
             ctl.ComboBox1.SelectedIndex = -1
             ' Set after clearing the index, since clearing the index also clears the text.
@@ -13,7 +13,7 @@ Partial Public Class Panel_Bratenia
         Next
     End Sub
 
-    Private Sub SendZoneTypesBtnPrg_Click(sender As Object, e As EventArgs)
+    Private Sub SendZoneTypesBtnPrg_Click(sender As Object, e As EventArgs) Handles SendZoneTypesBtnPrg.Click
         Dim Ans As String
         Dim sb As New System.Text.StringBuilder
         Dim Strng As String
@@ -51,22 +51,22 @@ Partial Public Class Panel_Bratenia
         End If
     End Sub
 
-    Private Sub Ent1RdbPrg_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Ent1RdbPrg_CheckedChanged(sender As Object, e As EventArgs) Handles Ent1PrgRb.CheckedChanged
         If Ent1PrgRb.Checked Then
             ' Saves the other input's event text before loading this input's, with "13A" as the
             ' default when nothing is saved.
             LastEntBPrg = EntXEvtNumTxtPrg.Text
-            If LastEntAPrg.Length = 0 Then
+            If String.IsNullOrEmpty(LastEntAPrg) Then
                 EntXEvtNumTxtPrg.Text = "13A"
             Else
                 EntXEvtNumTxtPrg.Text = LastEntAPrg
             End If
         End If
     End Sub
-    Private Sub Ent2RdbPrg_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Ent2RdbPrg_CheckedChanged(sender As Object, e As EventArgs) Handles Ent2PrgRb.CheckedChanged
         If Ent2PrgRb.Checked Then
             LastEntAPrg = EntXEvtNumTxtPrg.Text
-            If LastEntBPrg.Length = 0 Then
+            If String.IsNullOrEmpty(LastEntBPrg) Then
                 EntXEvtNumTxtPrg.Text = "131"
             Else
                 EntXEvtNumTxtPrg.Text = LastEntBPrg
@@ -74,11 +74,11 @@ Partial Public Class Panel_Bratenia
         End If
     End Sub
 
-    Private Sub SendEvtEntBtnVer_Click(sender As Object, e As EventArgs)
+    Private Sub SendEvtEntBtnVer_Click(sender As Object, e As EventArgs) Handles SendEvtEntBtnVer.Click
         SendData("HS0030", "NONE")
     End Sub
 
-    Private Sub SendEvtEntBtnPrg_Click(sender As Object, e As EventArgs)
+    Private Sub SendEvtEntBtnPrg_Click(sender As Object, e As EventArgs) Handles SendEvtEntBtnPrg.Click
         Dim NA, NP As String
         If EntXEnableChkPrg.Checked Then
             If Ent1PrgRb.Checked Then NA = "A" Else NA = "B"
@@ -95,11 +95,25 @@ Partial Public Class Panel_Bratenia
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         GenerarComandosAGrabar()
     End Sub
 
-    Private Sub SendPanicModeBtn_Click(sender As Object, e As EventArgs)
+    'Llena ListaComandos con los comandos de las reglas habilitadas, sin enviarlos, y los lista en
+    'el log. Cada ControlRegla arma su comando y SendData lo agrega a la lista.
+    Private Sub GenerarComandosAGrabar()
+        ListaComandos = New List(Of String)
+        GrabandoPerfil = True
+        For Each ctrlFrameP As ControlRegla In PanelModificacionReglas.Controls.OfType(Of ControlRegla)()
+            If ctrlFrameP.Enabled Then ctrlFrameP.SendBtn_Click(ctrlFrameP.SendBtn, EventArgs.Empty)
+        Next
+        GrabandoPerfil = False
+        For Each Comando As String In ListaComandos
+            PrintLog("Comando generado: " & Comando, True)
+        Next
+    End Sub
+
+    Private Sub SendPanicModeBtn_Click(sender As Object, e As EventArgs) Handles SendPanicModeBtn.Click
         If PanicoSilPrgRb.Checked Then
             ' A checked silent option sends "N", otherwise "S".
             SendData("HS0035N", "NONE")
@@ -107,7 +121,7 @@ Partial Public Class Panel_Bratenia
             SendData("HS0035S", "NONE")
         End If
     End Sub
-    Private Sub LeerPanicModeBtn_Click(sender As Object, e As EventArgs)
+    Private Sub LeerPanicModeBtn_Click(sender As Object, e As EventArgs) Handles LeerPanicModeBtn.Click
         SendData("HS0036", "NONE")
     End Sub
 

@@ -198,6 +198,18 @@ Partial Public Class Panel_Bratenia
     ''' This event also has Private scope, so handlers and RaiseEvent must both live in this class.
     ''' </summary>
     Private Event Ver As VerEventHandler
+    Public Delegate Sub DatosEventHandler(ByVal Datos As infoudp)
+    Public Delegate Sub ErroresEventHandler(ByVal Mensaje As String)
+    Public Delegate Sub VerEventHandler(ByVal Texto As String)
+    'Lleva a Mensajeria, en el hilo del formulario, lo que recibio un hilo de escucha.
+    Public Delegate Sub ActualizaDatosUDP()
+
+    'Datos de un mensaje recibido por UDP o TCP y de quien lo envio.
+    Public Class infoudp
+        Public Datos As String
+        Public Remoto As IPEndPoint
+        Public PorTcp As Boolean
+    End Class
 
     'variables para TCP
     Private TcpOpen As Boolean
@@ -211,6 +223,8 @@ Partial Public Class Panel_Bratenia
     ''' be marshalled through Invoke or BeginInvoke.
     ''' </summary>
     Private ServerThread As System.Threading.Thread
+    'Conexion del equipo aceptada por Server.
+    Private TcpCliente As TcpClient
     ''' <summary>
     ''' This field is Friend, so code elsewhere in the assembly may set it as well as this form.
     ''' </summary>
