@@ -76,6 +76,21 @@ Public Class InicioTests
         End Try
     End Sub
 
+    'ConfiguracionPanel guarda y recarga en cada eleccion de puerto: los demas ajustes siguen.
+    <Fact>
+    Sub GuardarYRecargarConservaLosDemasAjustes()
+        Dim Reglas As String = Ajustes.NombreReglas
+        Ajustes.Save()
+        Ajustes.Reload()
+        Ajustes.SMSCOM = "COM14"
+        Ajustes.Save()
+        Ajustes.Reload()
+        Assert.Equal("COM14", Ajustes.SMSCOM)
+        Assert.Equal(Reglas, Ajustes.NombreReglas)
+        Ajustes.SMSCOM = "COM13"
+        Ajustes.Save()
+    End Sub
+
     <Fact>
     Sub ElPerfilEligeElModeloYCargaLosControles()
         Dim Perfil As String = Path.GetTempFileName()
