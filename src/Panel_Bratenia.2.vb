@@ -829,10 +829,11 @@ Partial Public Class Panel_Bratenia
         End Try
     End Sub
 
-    'Mono no levanta DataReceived, asi que los puertos serie se leen aqui cada segundo.
+    'Mono no levanta DataReceived, asi que los puertos serie se leen aqui cada segundo; su
+    'ReadExisting espera datos si no hay ninguno, de ahi BytesToRead.
     Private Sub TimerCOM_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerCOM.Tick
-        If DeviceSerialPort.IsOpen Then RecibirCOM(DeviceSerialPort.ReadExisting)
-        If SmsSerialPort2.IsOpen Then RecibirModem(SmsSerialPort2.ReadExisting)
+        If DeviceSerialPort.IsOpen AndAlso DeviceSerialPort.BytesToRead > 0 Then RecibirCOM(DeviceSerialPort.ReadExisting)
+        If SmsSerialPort2.IsOpen AndAlso SmsSerialPort2.BytesToRead > 0 Then RecibirModem(SmsSerialPort2.ReadExisting)
     End Sub
 
     Private Sub RecibirCOM(ByVal Datos As String)
@@ -853,9 +854,9 @@ Partial Public Class Panel_Bratenia
         Buffer &= Datos
         Dim Fin As Integer = Buffer.LastIndexOf(vbLf)
         If Fin < 0 Then Return New String() {}
-        Dim Lineas() As String = Buffer.Substring(0, Fin).Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Lineas() As String = Buffer.Substring(0, Fin).Split(ControlChars.Lf)
         Buffer = Buffer.Substring(Fin + 1)
-        Return Lineas
+        Return Lineas.Select(Function(Linea) Linea.Trim).Where(Function(Linea) Linea.Length > 0).ToArray
     End Function
 
     'Envia Texto por SMS al numero de SmsNumberTxt con el modem GSM de My.Settings.SMSCOM, en

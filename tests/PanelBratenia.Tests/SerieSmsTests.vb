@@ -46,9 +46,11 @@ Public Class SerieSmsTests
 
     <Fact>
     Sub LasRespuestasDelModemVanAlLogDeSms()
-        Privado(Form, "RecibirModem", vbCrLf & "+CMGS: 7" & vbCrLf & vbCrLf & "OK" & vbCrLf)
-        Assert.Contains("+CMGS: 7", Form.LogSMS_RTB.Text)
-        Assert.Contains(" OK", Form.LogSMS_RTB.Text)
+        'Lo que sigue al "> " que el modem da a AT+CMGS.
+        Privado(Form, "RecibirModem", " " & vbCrLf & "+CMGS: 7" & vbCrLf & vbCrLf & "OK" & vbCrLf)
+        Assert.Equal(2, Form.LogSMS_RTB.Lines.Count(Function(l) l.Length > 0))
+        Assert.EndsWith(" +CMGS: 7", Form.LogSMS_RTB.Lines(0))
+        Assert.EndsWith(" OK", Form.LogSMS_RTB.Lines(1))
         Dim Archivo As String = Path.Combine(Application.StartupPath, "SMS_Log", Format(Now, "yyyy-MM-dd") & ".txt")
         Assert.Contains("+CMGS: 7", File.ReadAllText(Archivo))
     End Sub
