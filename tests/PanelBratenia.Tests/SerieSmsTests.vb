@@ -26,20 +26,15 @@ Public Class SerieSmsTests
         Assert.Contains("RX COM: RHS0035*1B", Form.LogRTB.Text)
     End Sub
 
+    'Sin numero: el mensaje y nada enviado; con numero pero sin modem: el log de errores.
     <Fact>
-    Sub SinNumeroNoSeEnviaElSms()
+    Sub ElSmsSinNumeroOSinModemNoSeEnvia()
         Form.SmsRadioBtn.Checked = True
-        Form.SmsNumberTxt.Text = ""
         Form.MsgTxt.Text = "HS0036"
+        Form.SmsNumberTxt.Text = ""
         Assert.Equal({"No ha escrito el numero al que enviar el SMS!"}, Modales(Sub() Pulsar(Form.SendUdpTcpBtn)))
         Assert.DoesNotContain("COM13", Form.ErrorLogRtb.Text)
-    End Sub
-
-    <Fact>
-    Sub SinModemElSmsVaAlLogDeErrores()
-        Form.SmsRadioBtn.Checked = True
         Form.SmsNumberTxt.Text = "1155550000"
-        Form.MsgTxt.Text = "HS0036"
         Pulsar(Form.SendUdpTcpBtn)
         Assert.Contains("No se pudo enviar el SMS por COM13", Form.ErrorLogRtb.Text)
     End Sub
