@@ -406,7 +406,7 @@ Partial Public Class Panel_Bratenia
         End If
 
         ' The final state follows TCPListening, so a failed InitServer leaves the button at "Start
-        ' TCP" with the UDP timer and stopwatch halted.
+        ' TCP" with the UDP timer and stopwatch halted and the UDP controls enabled again.
         If TCPListening Then
             StartTcpBtn.Tag = 1
             StartTcpBtn.Text = "Stop TCP"
@@ -414,6 +414,8 @@ Partial Public Class Panel_Bratenia
             'Salio todo mal
             StartTcpBtn.Tag = 0
             StartTcpBtn.Text = "Start TCP"
+            StartUdpBtn.Enabled = True
+            UdpRadioBtn.Enabled = True
             TimerUDP.Enabled = False
             TiempoUDP.Stop()
             TiempoUdpLbl.Text = "--:--:--"
@@ -446,6 +448,8 @@ Partial Public Class Panel_Bratenia
             'Salio todo mal
             StartUdpBtn.Tag = 0
             StartUdpBtn.Text = "Start UDP"
+            StartTcpBtn.Enabled = True
+            TcpRadioBtn.Enabled = True
             TimerUDP.Enabled = False
             TiempoUDP.Stop()
             TiempoUdpLbl.Text = "--:--:--"

@@ -39,8 +39,9 @@ Public Class EnlaceTests
         Assert.Equal("--:--:--", Form.TiempoUdpLbl.Text)
     End Sub
 
+    'Si el puerto no se abre, el boton vuelve a Start y el otro enlace queda disponible.
     <Fact>
-    Sub UnPuertoOcupadoDejaElBotonEnStartUdp()
+    Sub UnPuertoOcupadoDejaElBotonEnStartYElOtroEnlaceDisponible()
         'Mono abre los sockets con SO_REUSEADDR: el que ocupa el puerto no lo comparte.
         Using Ocupante As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
             Ocupante.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, False)
@@ -49,6 +50,16 @@ Public Class EnlaceTests
         End Using
         Assert.Equal("Start UDP", Form.StartUdpBtn.Text)
         Assert.Contains("No se pudo abrir el puerto UDP " & Puerto, Form.ErrorLogRtb.Text)
+        Assert.True(Form.StartTcpBtn.Enabled And Form.TcpRadioBtn.Enabled)
+
+        Form.StartTcpBtn.Visible = True
+        Dim OcupanteTcp As New TcpListener(IPAddress.Any, Puerto)
+        OcupanteTcp.Start()
+        Pulsar(Form.StartTcpBtn)
+        OcupanteTcp.Stop()
+        Assert.Equal("Start TCP", Form.StartTcpBtn.Text)
+        Assert.Contains("No se pudo abrir el puerto TCP " & Puerto, Form.ErrorLogRtb.Text)
+        Assert.True(Form.StartUdpBtn.Enabled And Form.UdpRadioBtn.Enabled)
     End Sub
 
     <Fact>
