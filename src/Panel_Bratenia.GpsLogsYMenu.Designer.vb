@@ -7,7 +7,7 @@ Partial Public Class Panel_Bratenia
         'SIA_UDP_VerRb
         '
         Me.SIA_UDP_VerRb.Size = New System.Drawing.Size(91, 17)
-        Me.SIA_UDP_VerRb.TabIndex = CType(2, Short)
+        Me.SIA_UDP_VerRb.TabIndex = 2
         Me.SIA_UDP_VerRb.Text = "SIA-IP UDP"
         Me.SIA_UDP_VerRb.UseVisualStyleBackColor = True
         '
@@ -19,7 +19,7 @@ Partial Public Class Panel_Bratenia
         Me.L_TCP_VerRb.Location = New System.Drawing.Point(10, 40)
         Me.L_TCP_VerRb.Name = "L_TCP_VerRb"
         Me.L_TCP_VerRb.Size = New System.Drawing.Size(91, 17)
-        Me.L_TCP_VerRb.TabIndex = CType(1, Short)
+        Me.L_TCP_VerRb.TabIndex = 1
         Me.L_TCP_VerRb.Text = "Bratenia TCP"
         Me.L_TCP_VerRb.UseVisualStyleBackColor = True
         '
@@ -32,7 +32,7 @@ Partial Public Class Panel_Bratenia
         Me.L_UDP_VerRb.Location = New System.Drawing.Point(10, 20)
         Me.L_UDP_VerRb.Name = "L_UDP_VerRb"
         Me.L_UDP_VerRb.Size = New System.Drawing.Size(93, 17)
-        Me.L_UDP_VerRb.TabIndex = CType(0, Short)
+        Me.L_UDP_VerRb.TabIndex = 0
         Me.L_UDP_VerRb.TabStop = True
         Me.L_UDP_VerRb.Text = "Bratenia UDP"
         Me.L_UDP_VerRb.UseVisualStyleBackColor = True
@@ -43,7 +43,7 @@ Partial Public Class Panel_Bratenia
         Me.LeerProtocoloBtn.Location = New System.Drawing.Point(10, 103)
         Me.LeerProtocoloBtn.Name = "LeerProtocoloBtn"
         Me.LeerProtocoloBtn.Size = New System.Drawing.Size(79, 27)
-        Me.LeerProtocoloBtn.TabIndex = CType(4, Short)
+        Me.LeerProtocoloBtn.TabIndex = 4
         Me.LeerProtocoloBtn.Text = "Leer"
         Me.LeerProtocoloBtn.UseVisualStyleBackColor = True
         '
@@ -55,7 +55,7 @@ Partial Public Class Panel_Bratenia
         Me.CodActDesactGpbVer.Location = New System.Drawing.Point(115, 106)
         Me.CodActDesactGpbVer.Name = "CodActDesactGpbVer"
         Me.CodActDesactGpbVer.Size = New System.Drawing.Size(243, 58)
-        Me.CodActDesactGpbVer.TabIndex = CType(3, Short)
+        Me.CodActDesactGpbVer.TabIndex = 3
         Me.CodActDesactGpbVer.TabStop = False
         Me.CodActDesactGpbVer.Text = "Codigo de activacion/desactivacion"
         '
@@ -65,7 +65,7 @@ Partial Public Class Panel_Bratenia
         Me.LeerCodActDesactBtn.Location = New System.Drawing.Point(158, 18)
         Me.LeerCodActDesactBtn.Name = "LeerCodActDesactBtn"
         Me.LeerCodActDesactBtn.Size = New System.Drawing.Size(79, 27)
-        Me.LeerCodActDesactBtn.TabIndex = CType(1, Short)
+        Me.LeerCodActDesactBtn.TabIndex = 1
         Me.LeerCodActDesactBtn.Text = "Leer"
         Me.LeerCodActDesactBtn.UseVisualStyleBackColor = True
         '
@@ -76,7 +76,7 @@ Partial Public Class Panel_Bratenia
         Me.CodActDesactVerTxt.Name = "CodActDesactVerTxt"
         Me.CodActDesactVerTxt.ReadOnly = True
         Me.CodActDesactVerTxt.Size = New System.Drawing.Size(138, 20)
-        Me.CodActDesactVerTxt.TabIndex = CType(0, Short)
+        Me.CodActDesactVerTxt.TabIndex = 0
         Me.CodActDesactVerTxt.WordWrap = False
         '
         'GpsTab
@@ -87,7 +87,7 @@ Partial Public Class Panel_Bratenia
         Me.GpsTab.Location = New System.Drawing.Point(4, 22)
         Me.GpsTab.Name = "GpsTab"
         Me.GpsTab.Size = New System.Drawing.Size(862, 598)
-        Me.GpsTab.TabIndex = CType(2, Short)
+        Me.GpsTab.TabIndex = 2
         Me.GpsTab.Text = "GPS"
         Me.GpsTab.UseVisualStyleBackColor = True
         '
@@ -97,7 +97,7 @@ Partial Public Class Panel_Bratenia
         Me.AutoScrollGpsRtb.Location = New System.Drawing.Point(184, 466)
         Me.AutoScrollGpsRtb.Name = "AutoScrollGpsRtb"
         Me.AutoScrollGpsRtb.Size = New System.Drawing.Size(82, 17)
-        Me.AutoScrollGpsRtb.TabIndex = CType(2, Short)
+        Me.AutoScrollGpsRtb.TabIndex = 2
         Me.AutoScrollGpsRtb.Text = "Autoscroll"
         Me.AutoScrollGpsRtb.UseVisualStyleBackColor = True
         '
@@ -108,7 +108,7 @@ Partial Public Class Panel_Bratenia
         Me.GroupBox43.Location = New System.Drawing.Point(184, 3)
         Me.GroupBox43.Name = "GroupBox43"
         Me.GroupBox43.Size = New System.Drawing.Size(664, 457)
-        Me.GroupBox43.TabIndex = CType(1, Short)
+        Me.GroupBox43.TabIndex = 1
         Me.GroupBox43.TabStop = False
         Me.GroupBox43.Text = "Reportes recibidos"
         '
@@ -117,7 +117,7 @@ Partial Public Class Panel_Bratenia
         Me.EventosRtb.Location = New System.Drawing.Point(7, 19)
         Me.EventosRtb.Name = "EventosRtb"
         Me.EventosRtb.Size = New System.Drawing.Size(648, 432)
-        Me.EventosRtb.TabIndex = CType(0, Short)
+        Me.EventosRtb.TabIndex = 0
         Me.EventosRtb.Text = ""
         '
         'GpsInfoBox
@@ -147,7 +147,7 @@ Partial Public Class Panel_Bratenia
         Me.GpsInfoBox.Location = New System.Drawing.Point(7, 3)
         Me.GpsInfoBox.Name = "GpsInfoBox"
         Me.GpsInfoBox.Size = New System.Drawing.Size(171, 457)
-        Me.GpsInfoBox.TabIndex = CType(0, Short)
+        Me.GpsInfoBox.TabIndex = 0
         Me.GpsInfoBox.TabStop = False
         Me.GpsInfoBox.Text = "GPS Info"
         '
@@ -157,7 +157,7 @@ Partial Public Class Panel_Bratenia
         Me.Label37.Location = New System.Drawing.Point(5, 375)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(40, 13)
-        Me.Label37.TabIndex = CType(19, Short)
+        Me.Label37.TabIndex = 19
         Me.Label37.Text = "iButton"
         '
         'VerMapaBtn
@@ -165,7 +165,7 @@ Partial Public Class Panel_Bratenia
         Me.VerMapaBtn.Location = New System.Drawing.Point(9, 339)
         Me.VerMapaBtn.Name = "VerMapaBtn"
         Me.VerMapaBtn.Size = New System.Drawing.Size(121, 27)
-        Me.VerMapaBtn.TabIndex = CType(1, Short)
+        Me.VerMapaBtn.TabIndex = 1
         Me.VerMapaBtn.Text = "Ver en mapa"
         Me.VerMapaBtn.UseVisualStyleBackColor = True
         '
@@ -176,7 +176,7 @@ Partial Public Class Panel_Bratenia
         Me.Fix3DLbl.Location = New System.Drawing.Point(10, 277)
         Me.Fix3DLbl.Name = "Fix3DLbl"
         Me.Fix3DLbl.Size = New System.Drawing.Size(58, 17)
-        Me.Fix3DLbl.TabIndex = CType(18, Short)
+        Me.Fix3DLbl.TabIndex = 18
         Me.Fix3DLbl.Text = "Not Fix"
         '
         'DatosValidosLbl
@@ -186,7 +186,7 @@ Partial Public Class Panel_Bratenia
         Me.DatosValidosLbl.Location = New System.Drawing.Point(10, 252)
         Me.DatosValidosLbl.Name = "DatosValidosLbl"
         Me.DatosValidosLbl.Size = New System.Drawing.Size(133, 17)
-        Me.DatosValidosLbl.TabIndex = CType(17, Short)
+        Me.DatosValidosLbl.TabIndex = 17
         Me.DatosValidosLbl.Text = "Datos No Validos"
         '
         'LeerGPSBtn
@@ -194,7 +194,7 @@ Partial Public Class Panel_Bratenia
         Me.LeerGPSBtn.Location = New System.Drawing.Point(9, 306)
         Me.LeerGPSBtn.Name = "LeerGPSBtn"
         Me.LeerGPSBtn.Size = New System.Drawing.Size(121, 27)
-        Me.LeerGPSBtn.TabIndex = CType(16, Short)
+        Me.LeerGPSBtn.TabIndex = 16
         Me.LeerGPSBtn.Text = "Leer GPS"
         Me.LeerGPSBtn.UseVisualStyleBackColor = True
         '
@@ -204,7 +204,7 @@ Partial Public Class Panel_Bratenia
         Me.SatelitesTxt.Name = "SatelitesTxt"
         Me.SatelitesTxt.ReadOnly = True
         Me.SatelitesTxt.Size = New System.Drawing.Size(64, 20)
-        Me.SatelitesTxt.TabIndex = CType(15, Short)
+        Me.SatelitesTxt.TabIndex = 15
         '
         'Label30
         '
@@ -212,7 +212,7 @@ Partial Public Class Panel_Bratenia
         Me.Label30.Location = New System.Drawing.Point(7, 196)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(82, 13)
-        Me.Label30.TabIndex = CType(14, Short)
+        Me.Label30.TabIndex = 14
         Me.Label30.Text = "Satelites en uso"
         '
         'RumboTxt
@@ -221,7 +221,7 @@ Partial Public Class Panel_Bratenia
         Me.RumboTxt.Name = "RumboTxt"
         Me.RumboTxt.ReadOnly = True
         Me.RumboTxt.Size = New System.Drawing.Size(64, 20)
-        Me.RumboTxt.TabIndex = CType(13, Short)
+        Me.RumboTxt.TabIndex = 13
         '
         'Label29
         '
@@ -229,7 +229,7 @@ Partial Public Class Panel_Bratenia
         Me.Label29.Location = New System.Drawing.Point(7, 167)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(41, 13)
-        Me.Label29.TabIndex = CType(12, Short)
+        Me.Label29.TabIndex = 12
         Me.Label29.Text = "Rumbo"
         '
         'VelocidadTxt
@@ -238,7 +238,7 @@ Partial Public Class Panel_Bratenia
         Me.VelocidadTxt.Name = "VelocidadTxt"
         Me.VelocidadTxt.ReadOnly = True
         Me.VelocidadTxt.Size = New System.Drawing.Size(64, 20)
-        Me.VelocidadTxt.TabIndex = CType(11, Short)
+        Me.VelocidadTxt.TabIndex = 11
         '
         'Label28
         '
@@ -246,7 +246,7 @@ Partial Public Class Panel_Bratenia
         Me.Label28.Location = New System.Drawing.Point(7, 138)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(83, 13)
-        Me.Label28.TabIndex = CType(10, Short)
+        Me.Label28.TabIndex = 10
         Me.Label28.Text = "Velocidad Km/h"
         '
         'LongitudTxt
@@ -255,7 +255,7 @@ Partial Public Class Panel_Bratenia
         Me.LongitudTxt.Name = "LongitudTxt"
         Me.LongitudTxt.ReadOnly = True
         Me.LongitudTxt.Size = New System.Drawing.Size(92, 20)
-        Me.LongitudTxt.TabIndex = CType(9, Short)
+        Me.LongitudTxt.TabIndex = 9
         '
         'Label27
         '
@@ -263,7 +263,7 @@ Partial Public Class Panel_Bratenia
         Me.Label27.Location = New System.Drawing.Point(7, 109)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(48, 13)
-        Me.Label27.TabIndex = CType(8, Short)
+        Me.Label27.TabIndex = 8
         Me.Label27.Text = "Longitud"
         '
         'LatitudTxt
@@ -272,7 +272,7 @@ Partial Public Class Panel_Bratenia
         Me.LatitudTxt.Name = "LatitudTxt"
         Me.LatitudTxt.ReadOnly = True
         Me.LatitudTxt.Size = New System.Drawing.Size(92, 20)
-        Me.LatitudTxt.TabIndex = CType(7, Short)
+        Me.LatitudTxt.TabIndex = 7
         '
         'Label26
         '
@@ -280,7 +280,7 @@ Partial Public Class Panel_Bratenia
         Me.Label26.Location = New System.Drawing.Point(7, 80)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(39, 13)
-        Me.Label26.TabIndex = CType(6, Short)
+        Me.Label26.TabIndex = 6
         Me.Label26.Text = "Latitud"
         '
         'HoraUtcTxt
@@ -289,7 +289,7 @@ Partial Public Class Panel_Bratenia
         Me.HoraUtcTxt.Name = "HoraUtcTxt"
         Me.HoraUtcTxt.ReadOnly = True
         Me.HoraUtcTxt.Size = New System.Drawing.Size(92, 20)
-        Me.HoraUtcTxt.TabIndex = CType(5, Short)
+        Me.HoraUtcTxt.TabIndex = 5
         '
         'Label25
         '
@@ -297,7 +297,7 @@ Partial Public Class Panel_Bratenia
         Me.Label25.Location = New System.Drawing.Point(7, 51)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(55, 13)
-        Me.Label25.TabIndex = CType(4, Short)
+        Me.Label25.TabIndex = 4
         Me.Label25.Text = "Hora UTC"
         '
         'HdopTxt
@@ -306,7 +306,7 @@ Partial Public Class Panel_Bratenia
         Me.HdopTxt.Name = "HdopTxt"
         Me.HdopTxt.ReadOnly = True
         Me.HdopTxt.Size = New System.Drawing.Size(64, 20)
-        Me.HdopTxt.TabIndex = CType(3, Short)
+        Me.HdopTxt.TabIndex = 3
         '
         'Label24
         '
@@ -314,7 +314,7 @@ Partial Public Class Panel_Bratenia
         Me.Label24.Location = New System.Drawing.Point(7, 225)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(87, 13)
-        Me.Label24.TabIndex = CType(2, Short)
+        Me.Label24.TabIndex = 2
         Me.Label24.Text = "HDOP(max 25.5)"
         '
         'FechaUtcTxt
@@ -323,7 +323,7 @@ Partial Public Class Panel_Bratenia
         Me.FechaUtcTxt.Name = "FechaUtcTxt"
         Me.FechaUtcTxt.ReadOnly = True
         Me.FechaUtcTxt.Size = New System.Drawing.Size(92, 20)
-        Me.FechaUtcTxt.TabIndex = CType(1, Short)
+        Me.FechaUtcTxt.TabIndex = 1
         '
         'Label23
         '
@@ -331,7 +331,7 @@ Partial Public Class Panel_Bratenia
         Me.Label23.Location = New System.Drawing.Point(7, 22)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(62, 13)
-        Me.Label23.TabIndex = CType(0, Short)
+        Me.Label23.TabIndex = 0
         Me.Label23.Text = "Fecha UTC"
         '
         'GprsSmsTab
@@ -346,7 +346,7 @@ Partial Public Class Panel_Bratenia
         Me.GprsSmsTab.Name = "GprsSmsTab"
         Me.GprsSmsTab.Padding = New System.Windows.Forms.Padding(3)
         Me.GprsSmsTab.Size = New System.Drawing.Size(862, 598)
-        Me.GprsSmsTab.TabIndex = CType(0, Short)
+        Me.GprsSmsTab.TabIndex = 0
         Me.GprsSmsTab.Text = "GPRS/SMS"
         Me.GprsSmsTab.UseVisualStyleBackColor = True
         '
@@ -355,7 +355,7 @@ Partial Public Class Panel_Bratenia
         Me.StartTcpBtn.Location = New System.Drawing.Point(112, 9)
         Me.StartTcpBtn.Name = "StartTcpBtn"
         Me.StartTcpBtn.Size = New System.Drawing.Size(100, 25)
-        Me.StartTcpBtn.TabIndex = CType(5, Short)
+        Me.StartTcpBtn.TabIndex = 5
         Me.StartTcpBtn.Tag = "0"
         Me.StartTcpBtn.Text = "Abrir TCP"
         Me.StartTcpBtn.UseVisualStyleBackColor = True
@@ -369,7 +369,7 @@ Partial Public Class Panel_Bratenia
         Me.LogAutoScrollChk.Location = New System.Drawing.Point(752, 379)
         Me.LogAutoScrollChk.Name = "LogAutoScrollChk"
         Me.LogAutoScrollChk.Size = New System.Drawing.Size(103, 17)
-        Me.LogAutoScrollChk.TabIndex = CType(4, Short)
+        Me.LogAutoScrollChk.TabIndex = 4
         Me.LogAutoScrollChk.Text = "Autoscroll log"
         Me.LogAutoScrollChk.UseVisualStyleBackColor = True
         '
@@ -379,7 +379,7 @@ Partial Public Class Panel_Bratenia
         Me.LogRTB.Location = New System.Drawing.Point(7, 42)
         Me.LogRTB.Name = "LogRTB"
         Me.LogRTB.Size = New System.Drawing.Size(849, 331)
-        Me.LogRTB.TabIndex = CType(2, Short)
+        Me.LogRTB.TabIndex = 2
         Me.LogRTB.Text = ""
         '
         'StartUdpBtn
@@ -387,7 +387,7 @@ Partial Public Class Panel_Bratenia
         Me.StartUdpBtn.Location = New System.Drawing.Point(7, 9)
         Me.StartUdpBtn.Name = "StartUdpBtn"
         Me.StartUdpBtn.Size = New System.Drawing.Size(100, 25)
-        Me.StartUdpBtn.TabIndex = CType(0, Short)
+        Me.StartUdpBtn.TabIndex = 0
         Me.StartUdpBtn.Tag = "0"
         Me.StartUdpBtn.Text = "Abrir UDP"
         Me.StartUdpBtn.UseVisualStyleBackColor = True
@@ -397,7 +397,7 @@ Partial Public Class Panel_Bratenia
         Me.SendUdpTcpBtn.Location = New System.Drawing.Point(112, 9)
         Me.SendUdpTcpBtn.Name = "SendUdpTcpBtn"
         Me.SendUdpTcpBtn.Size = New System.Drawing.Size(100, 25)
-        Me.SendUdpTcpBtn.TabIndex = CType(1, Short)
+        Me.SendUdpTcpBtn.TabIndex = 1
         Me.SendUdpTcpBtn.Text = "Enviar"
         Me.SendUdpTcpBtn.UseVisualStyleBackColor = True
         '
@@ -407,7 +407,7 @@ Partial Public Class Panel_Bratenia
         Me.MsgTxt.Location = New System.Drawing.Point(218, 9)
         Me.MsgTxt.Name = "MsgTxt"
         Me.MsgTxt.Size = New System.Drawing.Size(516, 20)
-        Me.MsgTxt.TabIndex = CType(3, Short)
+        Me.MsgTxt.TabIndex = 3
         '
         'TabPage2
         '
@@ -418,7 +418,7 @@ Partial Public Class Panel_Bratenia
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage2.Size = New System.Drawing.Size(862, 598)
-        Me.TabPage2.TabIndex = CType(3, Short)
+        Me.TabPage2.TabIndex = 3
         Me.TabPage2.Text = "Panel de Alarma"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
@@ -428,7 +428,7 @@ Partial Public Class Panel_Bratenia
         Me.LastContactIdGpb.Location = New System.Drawing.Point(7, 147)
         Me.LastContactIdGpb.Name = "LastContactIdGpb"
         Me.LastContactIdGpb.Size = New System.Drawing.Size(206, 62)
-        Me.LastContactIdGpb.TabIndex = CType(30, Short)
+        Me.LastContactIdGpb.TabIndex = 30
         Me.LastContactIdGpb.TabStop = False
         Me.LastContactIdGpb.Text = "Ultimo ContactID"
         '
@@ -439,7 +439,7 @@ Partial Public Class Panel_Bratenia
         Me.LastContactIdLbl.Location = New System.Drawing.Point(7, 26)
         Me.LastContactIdLbl.Name = "LastContactIdLbl"
         Me.LastContactIdLbl.Size = New System.Drawing.Size(17, 17)
-        Me.LastContactIdLbl.TabIndex = CType(25, Short)
+        Me.LastContactIdLbl.TabIndex = 25
         Me.LastContactIdLbl.Text = "?"
         '
         'MetricasPanelAlarmaGpb
@@ -450,7 +450,7 @@ Partial Public Class Panel_Bratenia
         Me.MetricasPanelAlarmaGpb.Location = New System.Drawing.Point(219, 0)
         Me.MetricasPanelAlarmaGpb.Name = "MetricasPanelAlarmaGpb"
         Me.MetricasPanelAlarmaGpb.Size = New System.Drawing.Size(207, 139)
-        Me.MetricasPanelAlarmaGpb.TabIndex = CType(28, Short)
+        Me.MetricasPanelAlarmaGpb.TabIndex = 28
         Me.MetricasPanelAlarmaGpb.TabStop = False
         Me.MetricasPanelAlarmaGpb.Text = "Metricas"
         '
@@ -460,7 +460,7 @@ Partial Public Class Panel_Bratenia
         Me.BateriaVehiculoVoltLbl.Location = New System.Drawing.Point(7, 41)
         Me.BateriaVehiculoVoltLbl.Name = "BateriaVehiculoVoltLbl"
         Me.BateriaVehiculoVoltLbl.Size = New System.Drawing.Size(145, 13)
-        Me.BateriaVehiculoVoltLbl.TabIndex = CType(5, Short)
+        Me.BateriaVehiculoVoltLbl.TabIndex = 5
         Me.BateriaVehiculoVoltLbl.Text = "Tension de alimentacion"
         '
         'SeñalGsmLbl
@@ -469,7 +469,7 @@ Partial Public Class Panel_Bratenia
         Me.SeñalGsmLbl.Location = New System.Drawing.Point(7, 16)
         Me.SeñalGsmLbl.Name = "SeñalGsmLbl"
         Me.SeñalGsmLbl.Size = New System.Drawing.Size(70, 13)
-        Me.SeñalGsmLbl.TabIndex = CType(2, Short)
+        Me.SeñalGsmLbl.TabIndex = 2
         Me.SeñalGsmLbl.Text = "Señal GSM"
         '
         'BateriaInternaVoltLbl
@@ -478,7 +478,7 @@ Partial Public Class Panel_Bratenia
         Me.BateriaInternaVoltLbl.Location = New System.Drawing.Point(7, 28)
         Me.BateriaInternaVoltLbl.Name = "BateriaInternaVoltLbl"
         Me.BateriaInternaVoltLbl.Size = New System.Drawing.Size(90, 13)
-        Me.BateriaInternaVoltLbl.TabIndex = CType(4, Short)
+        Me.BateriaInternaVoltLbl.TabIndex = 4
         Me.BateriaInternaVoltLbl.Text = "Bateria interna"
         '
         'EstadoPanelAlarmaGpb
@@ -493,7 +493,7 @@ Partial Public Class Panel_Bratenia
         Me.EstadoPanelAlarmaGpb.Location = New System.Drawing.Point(7, 0)
         Me.EstadoPanelAlarmaGpb.Name = "EstadoPanelAlarmaGpb"
         Me.EstadoPanelAlarmaGpb.Size = New System.Drawing.Size(206, 139)
-        Me.EstadoPanelAlarmaGpb.TabIndex = CType(27, Short)
+        Me.EstadoPanelAlarmaGpb.TabIndex = 27
         Me.EstadoPanelAlarmaGpb.TabStop = False
         Me.EstadoPanelAlarmaGpb.Text = "Estado"
         '
@@ -503,7 +503,7 @@ Partial Public Class Panel_Bratenia
         Me.PanelActLbl.Location = New System.Drawing.Point(7, 54)
         Me.PanelActLbl.Name = "PanelActLbl"
         Me.PanelActLbl.Size = New System.Drawing.Size(78, 13)
-        Me.PanelActLbl.TabIndex = CType(24, Short)
+        Me.PanelActLbl.TabIndex = 24
         Me.PanelActLbl.Text = "Panel activo"
         '
         'SistemaLbl
@@ -512,7 +512,7 @@ Partial Public Class Panel_Bratenia
         Me.SistemaLbl.Location = New System.Drawing.Point(7, 67)
         Me.SistemaLbl.Name = "SistemaLbl"
         Me.SistemaLbl.Size = New System.Drawing.Size(129, 13)
-        Me.SistemaLbl.TabIndex = CType(23, Short)
+        Me.SistemaLbl.TabIndex = 23
         Me.SistemaLbl.Text = "Problemas de sistema"
         '
         'SirenaLbl
@@ -521,7 +521,7 @@ Partial Public Class Panel_Bratenia
         Me.SirenaLbl.Location = New System.Drawing.Point(7, 80)
         Me.SirenaLbl.Name = "SirenaLbl"
         Me.SirenaLbl.Size = New System.Drawing.Size(43, 13)
-        Me.SirenaLbl.TabIndex = CType(22, Short)
+        Me.SirenaLbl.TabIndex = 22
         Me.SirenaLbl.Text = "Sirena"
         '
         'IntrusionLbl
@@ -530,7 +530,7 @@ Partial Public Class Panel_Bratenia
         Me.IntrusionLbl.Location = New System.Drawing.Point(7, 93)
         Me.IntrusionLbl.Name = "IntrusionLbl"
         Me.IntrusionLbl.Size = New System.Drawing.Size(56, 13)
-        Me.IntrusionLbl.TabIndex = CType(21, Short)
+        Me.IntrusionLbl.TabIndex = 21
         Me.IntrusionLbl.Text = "Intrusion"
         '
         'BatIntLbl
@@ -539,7 +539,7 @@ Partial Public Class Panel_Bratenia
         Me.BatIntLbl.Location = New System.Drawing.Point(7, 41)
         Me.BatIntLbl.Name = "BatIntLbl"
         Me.BatIntLbl.Size = New System.Drawing.Size(90, 13)
-        Me.BatIntLbl.TabIndex = CType(20, Short)
+        Me.BatIntLbl.TabIndex = 20
         Me.BatIntLbl.Text = "Bateria interna"
         '
         'AlimExtLbl
@@ -548,7 +548,7 @@ Partial Public Class Panel_Bratenia
         Me.AlimExtLbl.Location = New System.Drawing.Point(7, 28)
         Me.AlimExtLbl.Name = "AlimExtLbl"
         Me.AlimExtLbl.Size = New System.Drawing.Size(125, 13)
-        Me.AlimExtLbl.TabIndex = CType(19, Short)
+        Me.AlimExtLbl.TabIndex = 19
         Me.AlimExtLbl.Text = "Alimentacion externa"
         '
         'BusDatosLbl
@@ -557,7 +557,7 @@ Partial Public Class Panel_Bratenia
         Me.BusDatosLbl.Location = New System.Drawing.Point(7, 16)
         Me.BusDatosLbl.Name = "BusDatosLbl"
         Me.BusDatosLbl.Size = New System.Drawing.Size(81, 13)
-        Me.BusDatosLbl.TabIndex = CType(18, Short)
+        Me.BusDatosLbl.TabIndex = 18
         Me.BusDatosLbl.Text = "Bus de datos"
         '
         'ErrorLogTabPage
@@ -567,7 +567,7 @@ Partial Public Class Panel_Bratenia
         Me.ErrorLogTabPage.Name = "ErrorLogTabPage"
         Me.ErrorLogTabPage.Padding = New System.Windows.Forms.Padding(3)
         Me.ErrorLogTabPage.Size = New System.Drawing.Size(882, 636)
-        Me.ErrorLogTabPage.TabIndex = CType(2, Short)
+        Me.ErrorLogTabPage.TabIndex = 2
         Me.ErrorLogTabPage.Text = "Error Log"
         Me.ErrorLogTabPage.UseVisualStyleBackColor = True
         '
@@ -577,7 +577,7 @@ Partial Public Class Panel_Bratenia
         Me.ErrorLogRtb.Location = New System.Drawing.Point(7, 7)
         Me.ErrorLogRtb.Name = "ErrorLogRtb"
         Me.ErrorLogRtb.Size = New System.Drawing.Size(870, 500)
-        Me.ErrorLogRtb.TabIndex = CType(0, Short)
+        Me.ErrorLogRtb.TabIndex = 0
         Me.ErrorLogRtb.Text = ""
         '
         'SmsLogTab
@@ -587,7 +587,7 @@ Partial Public Class Panel_Bratenia
         Me.SmsLogTab.Name = "SmsLogTab"
         Me.SmsLogTab.Padding = New System.Windows.Forms.Padding(3)
         Me.SmsLogTab.Size = New System.Drawing.Size(882, 636)
-        Me.SmsLogTab.TabIndex = CType(3, Short)
+        Me.SmsLogTab.TabIndex = 3
         Me.SmsLogTab.Text = "SMS Log"
         Me.SmsLogTab.UseVisualStyleBackColor = True
         '
@@ -597,7 +597,7 @@ Partial Public Class Panel_Bratenia
         Me.LogSMS_RTB.Location = New System.Drawing.Point(7, 7)
         Me.LogSMS_RTB.Name = "LogSMS_RTB"
         Me.LogSMS_RTB.Size = New System.Drawing.Size(870, 500)
-        Me.LogSMS_RTB.TabIndex = CType(0, Short)
+        Me.LogSMS_RTB.TabIndex = 0
         Me.LogSMS_RTB.Text = ""
         '
         'ApagarEquipoBtn
@@ -605,7 +605,7 @@ Partial Public Class Panel_Bratenia
         Me.ApagarEquipoBtn.Location = New System.Drawing.Point(893, 285)
         Me.ApagarEquipoBtn.Name = "ApagarEquipoBtn"
         Me.ApagarEquipoBtn.Size = New System.Drawing.Size(128, 28)
-        Me.ApagarEquipoBtn.TabIndex = CType(21, Short)
+        Me.ApagarEquipoBtn.TabIndex = 21
         Me.ApagarEquipoBtn.Text = "Apagar Equipo"
         Me.ApagarEquipoBtn.UseVisualStyleBackColor = True
         '
@@ -616,7 +616,7 @@ Partial Public Class Panel_Bratenia
         Me.PictureBox1.Location = New System.Drawing.Point(893, 607)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(122, 65)
-        Me.PictureBox1.TabIndex = CType(7, Short)
+        Me.PictureBox1.TabIndex = 7
         Me.PictureBox1.TabStop = False
         '
         'OutPortGpb
@@ -630,7 +630,7 @@ Partial Public Class Panel_Bratenia
         Me.OutPortGpb.Location = New System.Drawing.Point(890, 140)
         Me.OutPortGpb.Name = "OutPortGpb"
         Me.OutPortGpb.Size = New System.Drawing.Size(125, 119)
-        Me.OutPortGpb.TabIndex = CType(6, Short)
+        Me.OutPortGpb.TabIndex = 6
         Me.OutPortGpb.TabStop = False
         Me.OutPortGpb.Text = "Enviar comandos por:"
         '
@@ -640,7 +640,7 @@ Partial Public Class Panel_Bratenia
         Me.TcpRadioBtn.Location = New System.Drawing.Point(5, 45)
         Me.TcpRadioBtn.Name = "TcpRadioBtn"
         Me.TcpRadioBtn.Size = New System.Drawing.Size(46, 17)
-        Me.TcpRadioBtn.TabIndex = CType(4, Short)
+        Me.TcpRadioBtn.TabIndex = 4
         Me.TcpRadioBtn.Text = "TCP"
         Me.TcpRadioBtn.UseVisualStyleBackColor = True
         Me.TcpRadioBtn.Visible = False
@@ -650,7 +650,7 @@ Partial Public Class Panel_Bratenia
         Me.SmsNumberTxt.Location = New System.Drawing.Point(7, 88)
         Me.SmsNumberTxt.Name = "SmsNumberTxt"
         Me.SmsNumberTxt.Size = New System.Drawing.Size(110, 20)
-        Me.SmsNumberTxt.TabIndex = CType(3, Short)
+        Me.SmsNumberTxt.TabIndex = 3
         '
         'SmsRadioBtn
         '
@@ -658,7 +658,7 @@ Partial Public Class Panel_Bratenia
         Me.SmsRadioBtn.Location = New System.Drawing.Point(5, 65)
         Me.SmsRadioBtn.Name = "SmsRadioBtn"
         Me.SmsRadioBtn.Size = New System.Drawing.Size(48, 17)
-        Me.SmsRadioBtn.TabIndex = CType(2, Short)
+        Me.SmsRadioBtn.TabIndex = 2
         Me.SmsRadioBtn.Text = "SMS"
         Me.SmsRadioBtn.UseVisualStyleBackColor = True
         '
@@ -669,7 +669,7 @@ Partial Public Class Panel_Bratenia
         Me.ComRadioBtn.Location = New System.Drawing.Point(5, 45)
         Me.ComRadioBtn.Name = "ComRadioBtn"
         Me.ComRadioBtn.Size = New System.Drawing.Size(49, 17)
-        Me.ComRadioBtn.TabIndex = CType(1, Short)
+        Me.ComRadioBtn.TabIndex = 1
         Me.ComRadioBtn.TabStop = True
         Me.ComRadioBtn.Text = "COM"
         Me.ComRadioBtn.UseVisualStyleBackColor = True
@@ -680,7 +680,7 @@ Partial Public Class Panel_Bratenia
         Me.UdpRadioBtn.Location = New System.Drawing.Point(5, 25)
         Me.UdpRadioBtn.Name = "UdpRadioBtn"
         Me.UdpRadioBtn.Size = New System.Drawing.Size(48, 17)
-        Me.UdpRadioBtn.TabIndex = CType(0, Short)
+        Me.UdpRadioBtn.TabIndex = 0
         Me.UdpRadioBtn.Text = "UDP"
         Me.UdpRadioBtn.UseVisualStyleBackColor = True
         '
@@ -691,7 +691,7 @@ Partial Public Class Panel_Bratenia
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
-        Me.MenuStrip1.TabIndex = CType(1, Short)
+        Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
         'ProgramaToolStripMenuItem
@@ -732,7 +732,7 @@ Partial Public Class Panel_Bratenia
         Me.IdActualTxt.MaxLength = 4
         Me.IdActualTxt.Name = "IdActualTxt"
         Me.IdActualTxt.Size = New System.Drawing.Size(40, 20)
-        Me.IdActualTxt.TabIndex = CType(1, Short)
+        Me.IdActualTxt.TabIndex = 1
         Me.IdActualTxt.Text = "0000"
         Me.IdActualTxt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
@@ -744,7 +744,7 @@ Partial Public Class Panel_Bratenia
         Me.Label2.Location = New System.Drawing.Point(12, 31)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(64, 15)
-        Me.Label2.TabIndex = CType(4, Short)
+        Me.Label2.TabIndex = 4
         Me.Label2.Text = "ID Actual"
         '
         'Label6
@@ -755,7 +755,7 @@ Partial Public Class Panel_Bratenia
         Me.Label6.Location = New System.Drawing.Point(340, 33)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(109, 13)
-        Me.Label6.TabIndex = CType(5, Short)
+        Me.Label6.TabIndex = 5
         Me.Label6.Text = "Ultima IP Remota:"
         '
         'IpRemotaLbl
@@ -764,7 +764,7 @@ Partial Public Class Panel_Bratenia
         Me.IpRemotaLbl.Location = New System.Drawing.Point(445, 33)
         Me.IpRemotaLbl.Name = "IpRemotaLbl"
         Me.IpRemotaLbl.Size = New System.Drawing.Size(28, 13)
-        Me.IpRemotaLbl.TabIndex = CType(4, Short)
+        Me.IpRemotaLbl.TabIndex = 4
         Me.IpRemotaLbl.Text = "-.-.-.-"
         '
         'PuertoEscuchaLbl
@@ -773,7 +773,7 @@ Partial Public Class Panel_Bratenia
         Me.PuertoEscuchaLbl.Location = New System.Drawing.Point(755, 33)
         Me.PuertoEscuchaLbl.Name = "PuertoEscuchaLbl"
         Me.PuertoEscuchaLbl.Size = New System.Drawing.Size(13, 13)
-        Me.PuertoEscuchaLbl.TabIndex = CType(6, Short)
+        Me.PuertoEscuchaLbl.TabIndex = 6
         Me.PuertoEscuchaLbl.Text = "?"
         '
         'Label7
@@ -784,7 +784,7 @@ Partial Public Class Panel_Bratenia
         Me.Label7.Location = New System.Drawing.Point(534, 33)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(118, 13)
-        Me.Label7.TabIndex = CType(7, Short)
+        Me.Label7.TabIndex = 7
         Me.Label7.Text = "Puerto de escucha:"
         '
         'StatusStrip1
@@ -793,7 +793,7 @@ Partial Public Class Panel_Bratenia
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 720)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(1024, 22)
-        Me.StatusStrip1.TabIndex = CType(8, Short)
+        Me.StatusStrip1.TabIndex = 8
         Me.StatusStrip1.Text = "StatusStrip1"
         '
         'ToolStripStatusLabel1
@@ -813,7 +813,7 @@ Partial Public Class Panel_Bratenia
         Me.UsarSoloEsteIdChk.Location = New System.Drawing.Point(128, 33)
         Me.UsarSoloEsteIdChk.Name = "UsarSoloEsteIdChk"
         Me.UsarSoloEsteIdChk.Size = New System.Drawing.Size(188, 17)
-        Me.UsarSoloEsteIdChk.TabIndex = CType(9, Short)
+        Me.UsarSoloEsteIdChk.TabIndex = 9
         Me.UsarSoloEsteIdChk.Text = "Enviar comandos solo con este ID"
         Me.UsarSoloEsteIdChk.UseVisualStyleBackColor = True
         '
@@ -825,7 +825,7 @@ Partial Public Class Panel_Bratenia
         Me.Label14.Location = New System.Drawing.Point(715, 33)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(82, 13)
-        Me.Label14.TabIndex = CType(11, Short)
+        Me.Label14.TabIndex = 11
         Me.Label14.Text = "Tiempo UDP:"
         '
         'TiempoUdpLbl
