@@ -43,8 +43,8 @@ Public Class ConfiguracionPanel
         ' The valid range is 0 to 65535. MaxLength 5 still allows "70000", so the range check is
         ' needed as well as the numeric one.
         If IsNumeric(UdpPortTxt.Text) = True Then
-            Dim j As Double = CDbl(UdpPortTxt.Text)
-            If j > 65535 Or j < 0 Then
+            Dim Puerto As Double = CDbl(UdpPortTxt.Text)
+            If Puerto > 65535 Or Puerto < 0 Then
                 UdpPortTxt.BackColor = Color.Salmon
                 UdpPortTxt.Focus()
                 PortOk = False

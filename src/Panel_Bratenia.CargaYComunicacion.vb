@@ -9,7 +9,7 @@ Partial Public Class Panel_Bratenia
 #End Region
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Panel_Bratenia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Title As String = ""
 
         'Registra el manejador de eventos para tomar todas las excepciones.

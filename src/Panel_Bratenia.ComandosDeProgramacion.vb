@@ -14,31 +14,27 @@ Partial Public Class Panel_Bratenia
     End Sub
 
     Private Sub SendZoneTypesBtnPrg_Click(sender As Object, e As EventArgs) Handles SendZoneTypesBtnPrg.Click
-        Dim Ans As String
         Dim sb As New System.Text.StringBuilder
-        Dim Strng As String
         Dim ZN As UInteger
-        Dim RELAY As String
+        Dim TipoZona As String
         sb.Append("HS0101")
         For Each ctl As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
             ' Index 0 and -1 (nothing chosen) both skip the zone.
             If ctl.Name.StartsWith("ModZoneTypePrg") AndAlso ctl.ComboBox1.SelectedIndex > 0 Then
                 ' "ModZoneTypePrg" is 14 characters, so the remainder is the zone number, e.g.
                 ' "ModZoneTypePrg7" gives 7; CInt throws if it is not numeric.
-                Strng = ctl.Name.Substring(14)
-                ZN = CInt(Strng)
+                ZN = CInt(ctl.Name.Substring(14))
                 ' The first two characters of the item text are sent as the type code.
-                RELAY = ctl.ComboBox1.SelectedItem.ToString.Substring(0, 2)
-                ' RELAY is already two characters and D2 pads only ZN, so zone 5 with item "03..."
-                ' appends "0503".
-                sb.Append(String.Format("{0:D2}{1:D2}", ZN, RELAY))
+                TipoZona = ctl.ComboBox1.SelectedItem.ToString.Substring(0, 2)
+                ' TipoZona is already two characters and D2 pads only ZN, so zone 5 with item
+                ' "03..." appends "0503".
+                sb.Append(String.Format("{0:D2}{1:D2}", ZN, TipoZona))
             End If
         Next
-        Ans = sb.ToString
         ' "HS0101" is 6 characters and each zone adds 4, so nothing is sent unless at least one
         ' zone is selected.
-        If Ans.Length > 7 Then
-            SendData(Ans, "NONE")
+        If sb.Length > 7 Then
+            SendData(sb.ToString, "NONE")
         End If
     End Sub
 
@@ -51,7 +47,7 @@ Partial Public Class Panel_Bratenia
         End If
     End Sub
 
-    Private Sub Ent1RdbPrg_CheckedChanged(sender As Object, e As EventArgs) Handles Ent1PrgRb.CheckedChanged
+    Private Sub Ent1PrgRb_CheckedChanged(sender As Object, e As EventArgs) Handles Ent1PrgRb.CheckedChanged
         If Ent1PrgRb.Checked Then
             ' Saves the other input's event text before loading this input's, with "13A" as the
             ' default when nothing is saved.
@@ -63,7 +59,7 @@ Partial Public Class Panel_Bratenia
             End If
         End If
     End Sub
-    Private Sub Ent2RdbPrg_CheckedChanged(sender As Object, e As EventArgs) Handles Ent2PrgRb.CheckedChanged
+    Private Sub Ent2PrgRb_CheckedChanged(sender As Object, e As EventArgs) Handles Ent2PrgRb.CheckedChanged
         If Ent2PrgRb.Checked Then
             LastEntAPrg = EntXEvtNumTxtPrg.Text
             If String.IsNullOrEmpty(LastEntBPrg) Then

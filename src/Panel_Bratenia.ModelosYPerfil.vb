@@ -353,9 +353,9 @@ Partial Public Class Panel_Bratenia
         ' control is disabled.
         SendZoneTypesBtnPrg.Enabled = False
         DeselZoneTypeBtnPrg.Enabled = False
-        For Each ctrlLabels As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
+        For Each ctrlZoneType As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
 
-            ctrlLabels.Enabled = False
+            ctrlZoneType.Enabled = False
 
         Next
 
@@ -505,9 +505,9 @@ Partial Public Class Panel_Bratenia
 
         SendZoneTypesBtnPrg.Enabled = False
         DeselZoneTypeBtnPrg.Enabled = False
-        For Each ctrlLabels As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
+        For Each ctrlZoneType As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
 
-            ctrlLabels.Enabled = False
+            ctrlZoneType.Enabled = False
 
         Next
     End Sub
@@ -652,9 +652,9 @@ Partial Public Class Panel_Bratenia
 
         SendZoneTypesBtnPrg.Enabled = False
         DeselZoneTypeBtnPrg.Enabled = False
-        For Each ctrlLabels As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
+        For Each ctrlZoneType As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
 
-            ctrlLabels.Enabled = False
+            ctrlZoneType.Enabled = False
 
         Next
     End Sub

@@ -12,7 +12,7 @@ Module Formulario
     End Property
 
     'La instancia por defecto de Panel_Bratenia, la que el programa hace formulario principal y a la
-    'que llaman ControlRegla y ControlSms; mostrarla corre Form1_Load.
+    'que llaman ControlRegla y ControlSms; mostrarla corre Panel_Bratenia_Load.
     Function Abrir() As Panel_Bratenia.Panel_Bratenia
         Dim Formulario As Panel_Bratenia.Panel_Bratenia = Panel_Bratenia.My.MyProject.Forms.Panel_Bratenia
         Formulario.Show()
