@@ -44,7 +44,7 @@ Public Class ConfiguracionPanel
         ' needed as well as the numeric one.
         If IsNumeric(UdpPortTxt.Text) = True Then
             Dim Puerto As Double = CDbl(UdpPortTxt.Text)
-            If Puerto > 65535 Or Puerto < 0 Then
+            If Puerto > Net.IPEndPoint.MaxPort Or Puerto < Net.IPEndPoint.MinPort Then
                 UdpPortTxt.BackColor = Color.Salmon
                 UdpPortTxt.Focus()
                 PortOk = False
