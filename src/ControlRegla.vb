@@ -58,8 +58,7 @@ Public Class ControlRegla
     Private Sub NumeroReglaTxt_LostFocus(sender As Object, e As System.EventArgs) Handles NumeroReglaTxt.LostFocus
         If Not IsNumeric(NumeroReglaTxt.Text) Then
             If NumeroReglaTxt.TextLength = 0 Then
-                Dim Numeros As String = My.Settings.NumeroReglasDefault
-                Dim ListaNumeros() As String = Numeros.Split(",")
+                Dim ListaNumeros() As String = My.Settings.NumeroReglasDefault.Split(",")
                 ' An emptied box takes its default from the comma list in settings at index Tag.
                 NumeroReglaTxt.Text = ListaNumeros(CInt(NumeroReglaTxt.Tag))
             Else

@@ -5,10 +5,6 @@ Imports System.Net.Sockets
 Partial Public Class Panel_Bratenia
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-#End Region
-
-
     Private Sub Panel_Bratenia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Title As String = ""
 

@@ -1,10 +1,6 @@
 Partial Public Class Panel_Bratenia
     Inherits System.Windows.Forms.Form
 
-    'Requerido por el Diseñador de Windows Forms
-
-    '   Declaración de controles.
-
     Private Sub DeselZoneTypeBtnPrg_Click(sender As Object, e As EventArgs) Handles DeselZoneTypeBtnPrg.Click
         For Each ctl As TiposDeZonas In ZoneTypesTabPrg.Controls.OfType(Of TiposDeZonas)()
             ctl.ComboBox1.SelectedIndex = -1

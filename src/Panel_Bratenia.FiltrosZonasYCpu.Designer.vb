@@ -1,9 +1,3 @@
-Imports System.Drawing.Image
-Imports System.IO.Ports
-Imports System.Drawing.Printing
-Imports System.Threading
-Imports System.ComponentModel
-
 Partial Public Class Panel_Bratenia
     Inherits System.Windows.Forms.Form
 
