@@ -29,8 +29,8 @@ Partial Public Class Panel_Bratenia
         'Selecciono la Tab correspondiente a Verificacion
         TabControl1.SelectedTab = VerificacionTabPage
 
-        Dim BtnsY As Integer
         Dim BtnsX As Integer
+        Dim BtnsY As Integer
 
         'Modificacion posicion de los botones cuando se trabaja en modo Produccion.
         If Environment.CommandLine.Contains("TracerProd") Then
@@ -53,10 +53,9 @@ Partial Public Class Panel_Bratenia
 
         ZoneTypesLoad()
 
-        ' BtnsY feeds the X coordinate and BtnsX the Y coordinate, so each panel stacks its
-        ' controls downward.
-        BtnsY = 4
-        BtnsX = 0
+        ' Each panel stacks its controls downward from (4, 0).
+        BtnsX = 4
+        BtnsY = 0
         ' APNs, Usuarios, Password and Companias are parallel lists. Index i of each belongs to
         ' the same entry, so they must be edited together and kept the same length.
         APNs = New List(Of String)(3)
@@ -93,8 +92,8 @@ Partial Public Class Panel_Bratenia
 
                 Dim ControlRegla As New ControlRegla
                 Dim BtnsUbicacion As New Point
-                BtnsUbicacion.X = BtnsY
-                BtnsUbicacion.Y = BtnsX
+                BtnsUbicacion.X = BtnsX
+                BtnsUbicacion.Y = BtnsY
 
                 With ControlRegla
                     .SoloLectura = False
@@ -143,17 +142,17 @@ Partial Public Class Panel_Bratenia
                 PanelModificacionReglas.Controls.Add(ControlRegla)
                 ' Rule controls are 80 px apart. Each panel has its own coordinates, so the
                 ' counters are reset before every loop.
-                BtnsX += 80
+                BtnsY += 80
             Next
-            BtnsY = 4
-            BtnsX = 0
+            BtnsX = 4
+            BtnsY = 0
 
             For p As Integer = 0 To ArrayNombresReglas.Length - 1
 
                 Dim ControlRegla As New ControlRegla
                 Dim BtnsUbicacion As New Point
-                BtnsUbicacion.X = BtnsY
-                BtnsUbicacion.Y = BtnsX
+                BtnsUbicacion.X = BtnsX
+                BtnsUbicacion.Y = BtnsY
 
                 With ControlRegla
                     .SoloLectura = True
@@ -210,17 +209,17 @@ Partial Public Class Panel_Bratenia
 
                 End With
                 PanelLeerReglas.Controls.Add(ControlRegla)
-                BtnsX += 80
+                BtnsY += 80
             Next
-            BtnsY = 4
-            BtnsX = 0
+            BtnsX = 4
+            BtnsY = 0
 
             For B As Integer = 0 To ArrayNombresReglas.Length - 1
 
                 Dim ControlSMSs As New ControlSms
                 Dim BtnsUbicacion As New Point
-                BtnsUbicacion.X = BtnsY
-                BtnsUbicacion.Y = BtnsX
+                BtnsUbicacion.X = BtnsX
+                BtnsUbicacion.Y = BtnsY
 
                 With ControlSMSs
                     .SoloLectura = True
@@ -235,17 +234,17 @@ Partial Public Class Panel_Bratenia
                 End With
                 PanelSmsReglasVer.Controls.Add(ControlSMSs)
                 ' SMS controls take 85 px each.
-                BtnsX += 85
+                BtnsY += 85
             Next
-            BtnsY = 4
-            BtnsX = 0
+            BtnsX = 4
+            BtnsY = 0
 
             For C As Integer = 0 To ArrayNombresReglas.Length - 1
 
                 Dim ControlSMSs As New ControlSms
                 Dim BtnsUbicacion As New Point
-                BtnsUbicacion.X = BtnsY
-                BtnsUbicacion.Y = BtnsX
+                BtnsUbicacion.X = BtnsX
+                BtnsUbicacion.Y = BtnsY
 
                 With ControlSMSs
                     .SoloLectura = False
@@ -258,7 +257,7 @@ Partial Public Class Panel_Bratenia
                     .Visible = True
                 End With
                 PanelSmsReglasProg.Controls.Add(ControlSMSs)
-                BtnsX += 85
+                BtnsY += 85
             Next
 
         Else
@@ -269,15 +268,15 @@ Partial Public Class Panel_Bratenia
         End If
 
         'Agrega los controles con la definicion de los timers.
-        BtnsY = 4
-        BtnsX = 0
+        BtnsX = 4
+        BtnsY = 0
         ' Sixteen timers, 0 to 15. The first column holds timers 0 to 9 and the rest move to X
         ' 344.
         For D As Integer = 0 To 15
             Dim ControlTimer As New TimerPanel
             Dim BtnsUbicacion As New Point
-            BtnsUbicacion.X = BtnsY
-            BtnsUbicacion.Y = BtnsX
+            BtnsUbicacion.X = BtnsX
+            BtnsUbicacion.Y = BtnsY
             With ControlTimer
                 .Name = "Timer" & D.ToString
 
@@ -343,12 +342,12 @@ Partial Public Class Panel_Bratenia
             End With
             TimersTab.Controls.Add(ControlTimer)
 
-            BtnsX += 51
+            BtnsY += 51
 
             ' Timer 9 sits at Y 459 (9 × 51), and timer 10 starts the second column at (344, 0).
             If D = 9 Then
-                BtnsY = 344
-                BtnsX = 0
+                BtnsX = 344
+                BtnsY = 0
             End If
 
         Next
